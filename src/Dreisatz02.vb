@@ -36,7 +36,7 @@ Public Class Dreisatz02
 		ByVal sender As Object, _
 		ByVal e As System.EventArgs) Handles Aufgabe22.Click
 
-		Text2.Text = "300 l Ol reichen für 20 Lampen, die an 25 Tagen jeweils 6 Stunden brennen.         " & vbLf &
+		Text2.Text = "300 l Öl reichen für 20 Lampen, die an 25 Tagen jeweils 6 Stunden brennen.         " & vbLf &
 			"Wie viel Öl benötigen 18 Lampen, die an 30 Tagen jeweils 5 Stunden brennen?"
 		Aufgabe22.Enabled = False
 		Loesung2.Visible = True
@@ -256,7 +256,7 @@ Public Class Dreisatz02
 		Dim pdf As Process
 		' The URL opens in the default browser. The returned Process can be Nothing if an already
 		' running program takes the request.
-		pdf = Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe1.pdf")
+		pdf = Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe21.pdf")
 	End Sub
 	Private Sub Loesung2_Click( _
    ByVal sender As Object, _

@@ -433,7 +433,7 @@ Partial Class Dreisatz04
         Me.Controls.Add(Me.Aufgabe42)
         Me.Controls.Add(Me.Aufgabe41)
         Me.Name = "Dreisatz04"
-        Me.Text = "Dreisatz Inhalt Seite 3"
+        Me.Text = "Dreisatz Inhalt Seite 5"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
         Me.PerformLayout()
