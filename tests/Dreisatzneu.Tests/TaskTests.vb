@@ -40,22 +40,16 @@ Public Class TaskTests
     <InlineData(GetType(Dreisatz04), "Eintrag5", "Loesung5", "180")>
     <InlineData(GetType(Dreisatz04), "Eintrag8", "Loesung7", "3840")>
     Public Sub EnterLocksTheBoxAndShowsTheLoesungButtonOnlyForAWrongAnswer(pageType As Type, box As String, loesung As String, answer As String)
-        Using page = ShowPage(pageType)
-            Dim entry = CType(page.Controls(box), TextBoxBase)
-            entry.Text = answer
-            Assert.Equal(1, PressKey(entry, ChrW(13)))
-            Assert.Equal(answer, entry.Text)
-            Assert.True(entry.ReadOnly)
-            Assert.False(page.Controls(loesung).Visible)
-        End Using
-        Using page = ShowPage(pageType)
-            Dim entry = CType(page.Controls(box), TextBoxBase)
-            entry.Text = "0"
-            Assert.Equal(1, PressKey(entry, ChrW(13)))
-            Assert.Equal(answer, entry.Text)
-            Assert.True(entry.ReadOnly)
-            Assert.True(page.Controls(loesung).Visible)
-        End Using
+        For Each typed In {answer, "0"}
+            Using page = ShowPage(pageType)
+                Dim entry = CType(page.Controls(box), TextBoxBase)
+                entry.Text = typed
+                Assert.Equal(1, PressKey(entry, ChrW(13)))
+                Assert.Equal(answer, entry.Text)
+                Assert.True(entry.ReadOnly)
+                Assert.Equal(typed <> answer, page.Controls(loesung).Visible)
+            End Using
+        Next
     End Sub
 
     <Theory>
