@@ -88,7 +88,7 @@ Public Class Dreisatz02
 	   ByVal sender As Object, _
 	   ByVal e As System.EventArgs) Handles Aufgabe27.Click
 
-		' Eintrag7 allows 5 characters, so a two-decimal answer such as "61,79" just fits.
+		' Eintrag7 allows 5 characters, so a two-decimal answer such as "61,87" just fits.
 		Text7.Text = "Die Bahnfracht für eine Sendung im Gesamtgewicht von 2 630 kg kostet 360 €.    " & "Ergebnis:               €" & vbLf & _
 			 "Wie hoch sind die Kosten für 452 kg?" & vbLf & _
 			 "Tragen Sie das Ergebnis auf 2 Stellen nach dem Komma gerundet ein."
@@ -188,8 +188,8 @@ Public Class Dreisatz02
 	  ByVal sender As Object, _
 	  ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag5.KeyPress
 		If (e.KeyChar = Chr(13)) Then
-			' Eintrag5 allows 6 characters, exactly the length of "166,08".
-			If (Eintrag5.Text = "166,08") Then
+			' Eintrag5 allows 6 characters, exactly the length of "166,15".
+			If (Eintrag5.Text = "166,15") Then
 				MsgBox("Richtig")
 				Eintrag5.ReadOnly = True
 
@@ -198,7 +198,7 @@ Public Class Dreisatz02
 				MsgBox("Bitte eíne Eingabe machen!")
 			Else
 				MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
-				Eintrag5.Text = "166,08"
+				Eintrag5.Text = "166,15"
 				Eintrag5.ReadOnly = True
 				Loesung5.Visible = True
 				Loesung5.Focus()
@@ -210,7 +210,7 @@ Public Class Dreisatz02
   ByVal sender As Object, _
   ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag7.KeyPress
 		If (e.KeyChar = Chr(13)) Then
-			If (Eintrag7.Text = "61,79") Then
+			If (Eintrag7.Text = "61,87") Then
 				MsgBox("Richtig")
 				Eintrag7.ReadOnly = True
 
@@ -219,7 +219,7 @@ Public Class Dreisatz02
 				MsgBox("Bitte eíne Eingabe machen!")
 			Else
 				MsgBox("Der Eintrag ist falsch. Die richtige Lösung wird eingetragen.")
-				Eintrag7.Text = "61,79"
+				Eintrag7.Text = "61,87"
 				Eintrag7.ReadOnly = True
 				Loesung7.Visible = True
 				Loesung7.Focus()

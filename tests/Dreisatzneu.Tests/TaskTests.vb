@@ -27,8 +27,8 @@ Public Class TaskTests
     <InlineData(GetType(Dreisatz01), "Eintrag9", "Loesung9", "25")>
     <InlineData(GetType(Dreisatz02), "Eintrag1", "Loesung1", "1,25")>
     <InlineData(GetType(Dreisatz02), "Eintrag3", "Loesung3", "52,5")>
-    <InlineData(GetType(Dreisatz02), "Eintrag5", "Loesung5", "166,08")>
-    <InlineData(GetType(Dreisatz02), "Eintrag7", "Loesung7", "61,79")>
+    <InlineData(GetType(Dreisatz02), "Eintrag5", "Loesung5", "166,15")>
+    <InlineData(GetType(Dreisatz02), "Eintrag7", "Loesung7", "61,87")>
     <InlineData(GetType(Dreisatz02), "Eintrag9", "Loesung9", "400")>
     <InlineData(GetType(Dreisatz03), "Eintrag1", "Loesung1", "3,375")>
     <InlineData(GetType(Dreisatz03), "Eintrag3", "Loesung3", "24")>
