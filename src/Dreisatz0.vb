@@ -87,6 +87,7 @@ Public Class Dreisatz0
         Me.Close()
     End Sub
     Private Sub Rechner_Click(sender As Object, e As EventArgs) Handles Rechner.Click
+        If p IsNot Nothing Then p.Dispose()
         p = Process.Start("calc.exe")
         ' MainWindowHandle is not available until the new process has a message loop, so the wait
         ' must come before SetWindowPos.
