@@ -253,25 +253,21 @@ Public Class Dreisatz02
 	Private Sub Loesung1_Click( _
 	  ByVal sender As Object, _
 	  ByVal e As System.EventArgs) Handles Loesung1.Click
-		Dim pdf As Process
-		' The URL opens in the default browser. The returned Process can be Nothing if an already
-		' running program takes the request.
-		pdf = Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe21.pdf")
+		' The URL opens in the default browser.
+		Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe21.pdf")
 	End Sub
 	Private Sub Loesung2_Click( _
    ByVal sender As Object, _
    ByVal e As System.EventArgs) Handles Loesung2.Click
 
-		Dim pdf As Process
-		pdf = Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe22.pdf")
+		Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe22.pdf")
 
 	End Sub
 	Private Sub Loesung3_Click( _
 	 ByVal sender As Object, _
 	 ByVal e As System.EventArgs) Handles Loesung3.Click
 
-		Dim pdf As Process
-		pdf = Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe23.pdf")
+		Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe23.pdf")
 
 	End Sub
 	Private Sub Loesung4_Click( _
@@ -279,50 +275,43 @@ Public Class Dreisatz02
 	 ByVal e As System.EventArgs) Handles Loesung4.Click
 
 
-		Dim pdf As Process
-		pdf = Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe24.pdf")
+		Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe24.pdf")
 
 	End Sub
 	Private Sub Loesung5_Click( _
 	 ByVal sender As Object, _
 	 ByVal e As System.EventArgs) Handles Loesung5.Click
-		Dim pdf As Process
-		pdf = Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe25.pdf")
+		Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe25.pdf")
 
 	End Sub
 	Private Sub Loesung6_Click( _
 	ByVal sender As Object, _
 	ByVal e As System.EventArgs) Handles Loesung6.Click
-		Dim pdf As Process
-		pdf = Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe26.pdf")
+		Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe26.pdf")
 	End Sub
 
 	Private Sub Loesung7_Click( _
 ByVal sender As Object, _
 ByVal e As System.EventArgs) Handles Loesung7.Click
-		Dim pdf As Process
-		pdf = Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe27.pdf")
+		Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe27.pdf")
 	End Sub
 	Private Sub Loesung8_Click( _
 ByVal sender As Object, _
 ByVal e As System.EventArgs) Handles Loesung8.Click
-		Dim pdf As Process
-		pdf = Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe28.pdf")
+		Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe28.pdf")
 
 	End Sub
 	Private Sub Loesung9_Click( _
  ByVal sender As Object, _
  ByVal e As System.EventArgs) Handles Loesung9.Click
-		Dim pdf As Process
-		pdf = Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe29.pdf")
+		Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe29.pdf")
 
 	End Sub
 
 	Private Sub Loesung10_Click( _
  ByVal sender As Object, _
  ByVal e As System.EventArgs) Handles Loesung10.Click
-		Dim pdf As Process
-		pdf = Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe30.pdf")
+		Process.Start("https://www.uebungsblatt.example/Dreisatz/Dreisatz_Aufgabe30.pdf")
 
 
 	End Sub
