@@ -87,7 +87,7 @@ Public Class Dreisatz03
         Loesung10.Focus()
     End Sub
     Private Sub Eintrag1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag1.KeyPress
-        If e.KeyChar = CChar(ChrW(13)) Then
+        If e.KeyChar = ChrW(13) Then
             ' The answer is compared as exact text, so the decimal comma is required and "3.375"
             ' or "3,3750" counts as wrong. The solution is 6 h · 45 km/h / 80 km/h = 3,375 h. Its
             ' 5 characters exactly fill MaxLength 5, so a longer answer also needs a larger
@@ -114,7 +114,7 @@ Public Class Dreisatz03
         End If
     End Sub
     Private Sub Eintrag3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag3.KeyPress
-        If e.KeyChar = CChar(ChrW(13)) Then
+        If e.KeyChar = ChrW(13) Then
             ' 3 members · 32 days / 4 members = 24 days. Two characters fit MaxLength 2.
             If Eintrag3.Text = "24" Then
                 MsgBox("Richtig")
@@ -138,7 +138,7 @@ Public Class Dreisatz03
     ''' numbers.
     ''' </summary>
     Private Sub Eintrag6_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag6.KeyPress
-        If e.KeyChar = CChar(ChrW(13)) Then
+        If e.KeyChar = ChrW(13) Then
             ' 60 bags · 50 g / 125 g = 24 bags.
             If Eintrag6.Text = "24" Then
                 MsgBox("Richtig")
@@ -161,7 +161,7 @@ Public Class Dreisatz03
     ''' This box belongs to Text7 and Loesung7.
     ''' </summary>
     Private Sub Eintrag8_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag8.KeyPress
-        If e.KeyChar = CChar(ChrW(13)) Then
+        If e.KeyChar = ChrW(13) Then
             ' 403,20 € / 168 = 2,40 € per glass, and 2,40 € · 36 = 86,40 €. The trailing zero must
             ' be typed, and the 5 characters fill MaxLength 5.
             If Eintrag8.Text = "86,40" Then
@@ -185,7 +185,7 @@ Public Class Dreisatz03
     ''' This box belongs to Text9 and Loesung9.
     ''' </summary>
     Private Sub Eintrag10_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Eintrag10.KeyPress
-        If e.KeyChar = CChar(ChrW(13)) Then
+        If e.KeyChar = ChrW(13) Then
             ' 6,5 h · 2 pumps · 2100 t / (1300 t · 3 pumps) = 7 h. MaxLength is 1, so only a
             ' one-digit answer can be typed.
             If Eintrag10.Text = "7" Then
