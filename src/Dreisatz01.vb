@@ -110,7 +110,6 @@ Public Class Dreisatz01
                 Loesung1.Focus()
             End If
         End If
-        Return
     End Sub
 
     Private Sub Eintrag3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag3.KeyPress
@@ -130,7 +129,6 @@ Public Class Dreisatz01
                 Loesung3.Focus()
             End If
         End If
-        Return
     End Sub
 
     Private Sub Eintrag5_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag5.KeyPress
@@ -149,7 +147,6 @@ Public Class Dreisatz01
                 Loesung5.Focus()
             End If
         End If
-        Return
     End Sub
 
     Private Sub Eintrag7_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag7.KeyPress
@@ -169,7 +166,6 @@ Public Class Dreisatz01
                 Loesung7.Focus()
             End If
         End If
-        Return
     End Sub
 
     Private Sub Eintrag9_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Eintrag9.KeyPress
@@ -188,7 +184,6 @@ Public Class Dreisatz01
                 Loesung9.Focus()
             End If
         End If
-        Return
     End Sub
 
     Private Sub Loesung1_Click(sender As Object, e As EventArgs) Handles Loesung1.Click
