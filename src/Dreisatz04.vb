@@ -195,7 +195,7 @@ Public Class Dreisatz04
         p.WaitForInputIdle()
         ' New IntPtr(-1) is HWND_TOPMOST, keeping the calculator above this form. With SWP_NOSIZE
         ' Or SWP_NOMOVE (= 3), the zero position and size arguments are ignored.
-        SetWindowPos(p.MainWindowHandle(), New IntPtr(-1), 0, 0, 0, 0, (SWP_NOSIZE Or SWP_NOMOVE))
+        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
     End Sub
 
 End Class
